@@ -1,0 +1,72 @@
+<Global.System.Serializable(), _
+ Global.System.ComponentModel.DesignerCategoryAttribute("Code"), _
+ Global.System.ComponentModel.DesignTimeVisible(False)> _
+Public Class bjcckiosDst
+    Inherits Global.System.Data.DataSet
+
+    Sub New()
+        MyBase.New()
+        Me.BuildDataTables()
+    End Sub
+
+    Public Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context)
+    End Sub
+
+#Region "Designer properties and methods"
+
+    Private Sub BuildDataTables()
+
+        Dim dataSource As Global.System.Data.DataTable
+
+        ' Table DataTable : bjcckios
+        dataSource = New Global.System.Data.DataTable
+        Tables.Add(dataSource)
+        With dataSource
+            .TableName = "bjcckios"
+            .Columns.Add(New Global.System.Data.DataColumn("iono", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("frmtype", GetType(Integer)))
+            .Columns.Add(New Global.System.Data.DataColumn("panid", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("readerdate", GetType(Global.System.DateTime)))
+            .Columns.Add(New Global.System.Data.DataColumn("sdate", GetType(Global.System.DateTime)))
+            .Columns.Add(New Global.System.Data.DataColumn("ckid", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("custid", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("lreason", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("prtto", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("isshenhe", GetType(Boolean)))
+            .Columns.Add(New Global.System.Data.DataColumn("btype", GetType(Integer)))
+            .Columns.Add(New Global.System.Data.DataColumn("cbussiness", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("status", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("outdate", GetType(Global.System.DateTime)))
+            .Columns.Add(New Global.System.Data.DataColumn("indate", GetType(Global.System.DateTime)))
+            .Columns.Add(New Global.System.Data.DataColumn("curdate", GetType(Global.System.DateTime)))
+            .Columns.Add(New Global.System.Data.DataColumn("adjustdate", GetType(Global.System.DateTime)))
+            .Columns.Add(New Global.System.Data.DataColumn("departmentid", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("remarks", GetType(String)))
+            .Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {dataSource.Columns("iono")}, True))
+        End With
+
+        ' Table DataTable : bjcioitems
+        dataSource = New Global.System.Data.DataTable
+        Tables.Add(dataSource)
+        With dataSource
+            .TableName = "bjcioitems"
+            .Columns.Add(New Global.System.Data.DataColumn("iono", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("itemid", GetType(Integer)))
+            .Columns.Add(New Global.System.Data.DataColumn("ct", GetType(Single)))
+            .Columns.Add(New Global.System.Data.DataColumn("tsum", GetType(Double)))
+            .Columns.Add(New Global.System.Data.DataColumn("standid", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("curcun", GetType(Single)))
+            .Columns.Add(New Global.System.Data.DataColumn("curprice", GetType(Double)))
+            .Columns.Add(New Global.System.Data.DataColumn("cursumcount", GetType(Double)))
+            .Columns.Add(New Global.System.Data.DataColumn("actcun", GetType(Single)))
+            .Columns.Add(New Global.System.Data.DataColumn("actsumcount", GetType(Double)))
+            .Columns.Add(New Global.System.Data.DataColumn("remarks", GetType(String)))
+            .Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {dataSource.Columns("iono"), dataSource.Columns("itemid")}, True))
+        End With
+
+    End Sub
+
+#End Region
+
+End Class

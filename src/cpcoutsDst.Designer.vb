@@ -1,0 +1,84 @@
+<Global.System.Serializable(), _
+ Global.System.ComponentModel.DesignerCategoryAttribute("Code"), _
+ Global.System.ComponentModel.DesignTimeVisible(False)> _
+Public Class cpcoutsDst
+    Inherits Global.System.Data.DataSet
+
+    Sub New()
+        MyBase.New()
+        Me.BuildDataTables()
+    End Sub
+
+    Public Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context)
+    End Sub
+
+#Region "Designer properties and methods"
+
+    Private Sub BuildDataTables()
+
+        Dim dataSource As Global.System.Data.DataTable
+
+        ' Table DataTable : cpcouts
+        dataSource = New Global.System.Data.DataTable
+        Tables.Add(dataSource)
+        With dataSource
+            .TableName = "cpcouts"
+            .Columns.Add(New Global.System.Data.DataColumn("outno", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("planid", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("outdate", GetType(Global.System.DateTime)))
+            .Columns.Add(New Global.System.Data.DataColumn("outtype", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("marker", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("markedate", GetType(Global.System.DateTime)))
+            .Columns.Add(New Global.System.Data.DataColumn("remarks", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("tjs", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("shr", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("shtel", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("shads", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("jstype", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("closed", GetType(Boolean)))
+            .Columns.Add(New Global.System.Data.DataColumn("closedate", GetType(Global.System.DateTime)))
+            .Columns.Add(New Global.System.Data.DataColumn("trans3", GetType(String)))
+            .Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {dataSource.Columns("outno")}, True))
+        End With
+
+        ' Table DataTable : cpcoutitems
+        dataSource = New Global.System.Data.DataTable
+        Tables.Add(dataSource)
+        With dataSource
+            .TableName = "cpcoutitems"
+            .Columns.Add(New Global.System.Data.DataColumn("outno", GetType(String)))
+            dataSource.Columns.Add(New Global.System.Data.DataColumn("itemid", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
+            .Columns("itemid").AutoIncrement = True
+            .Columns("itemid").AutoIncrementSeed = 1
+            .Columns("itemid").AutoIncrementStep = 1
+            .Columns.Add(New Global.System.Data.DataColumn("kwid", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("outdate", GetType(Global.System.DateTime)))
+            .Columns.Add(New Global.System.Data.DataColumn("boxno", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("boxtype", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("guino", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("guiname", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("bzno", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("qt", GetType(Integer)))
+            .Columns.Add(New Global.System.Data.DataColumn("unit", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("wujin", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("checking", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("inbox", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("inware", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("setting", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("getting", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("status", GetType(Boolean)))
+            .Columns.Add(New Global.System.Data.DataColumn("remarks", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("zxitem", GetType(Integer)))
+            .Columns.Add(New Global.System.Data.DataColumn("planid", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("odcode", GetType(String)))
+            .Columns.Add(New Global.System.Data.DataColumn("iserror", GetType(Boolean)))
+            .Columns.Add(New Global.System.Data.DataColumn("js", GetType(Single)))
+            .Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {dataSource.Columns("outno"), dataSource.Columns("itemid")}, True))
+        End With
+
+    End Sub
+
+#End Region
+
+End Class

@@ -1,0 +1,44 @@
+Option Explicit On
+Imports System
+Imports System.Data
+Imports System.Runtime.Serialization
+Imports System.Data.Odbc
+''' <summary>
+''' Tree of part classes keyed on classid.
+''' </summary>
+<System.Serializable(), _
+ System.ComponentModel.DesignerCategory("Code")> _
+Public Class partclassDst
+    Inherits DataSet
+
+    Public Sub New()
+        MyBase.New()
+
+        BuildDataTables()
+
+    End Sub
+
+    Public Sub New(ByVal info As SerializationInfo, ByVal context As StreamingContext)
+        MyBase.New(info, context)
+    End Sub
+
+    Private Sub BuildDataTables()
+
+        Dim mainTable As DataTable = New DataTable("partclass")
+        With mainTable.Columns
+            .Add("classid", GetType(System.String))
+            .Add("classname", GetType(System.String))
+            .Add("description", GetType(System.String))
+            .Add("isend", GetType(System.Boolean))
+            .Add("grade", GetType(System.Int32))
+            ' parentid is not checked against classid, and isend and grade are kept only by
+            ' whoever writes the rows.
+            .Add("parentid", GetType(System.String))
+        End With
+        With mainTable
+            .PrimaryKey = New DataColumn() {.Columns(0)}
+        End With
+        Me.Tables.Add(mainTable)
+    End Sub
+
+End Class
