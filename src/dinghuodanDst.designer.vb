@@ -18,6 +18,7 @@ Public Class dinghuodanDst
         dt_dinghuodan = New System.Data.DataTable("dinghuodan")
         cols_dinghuodan = dt_dinghuodan.Columns
         cols_dinghuodan.Add("supsname",GetType(String))
+        cols_dinghuodan.Add("projectid", GetType(String))
         cols_dinghuodan.Add("materid", GetType(String))
         cols_dinghuodan.Add("slnname", GetType(String))
         cols_dinghuodan.Add("bmcl", GetType(String))

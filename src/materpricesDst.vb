@@ -27,7 +27,6 @@ Public Class materpricesDst
             .Add("pricetype", GetType(String))
             .Add("uprice", GetType(Decimal))
             .Add("lotlimit", GetType(Integer))
-            .Add("lotlimit", GetType(Boolean))
         End With
         With tablemprices
             ' materid plus pricetype is the key. A material may have one price under each price
