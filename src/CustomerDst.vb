@@ -17,13 +17,14 @@ Public Class CustomerDst
         ' This constructor serves deserialization. The schema and rows come from the serialized
         ' data, not from BuildDataTables.
         MyBase.New(info, context)
+        AddHandler Me.Tables("Customer").TableNewRow, AddressOf NewCustomerRow
     End Sub
     
     Private Sub BuildDataTables()
         '主表Customer
         Dim tbl0 As New DataTable("Customer")
         With tbl0.Columns
-            .Add("khbh", GetType(System.String)).DefaultValue = Guid.NewGuid()
+            .Add("khbh", GetType(System.String))
             ' ck, rk and bj allow null, so each holds True, False or DBNull. Code reading them
             ' must handle all three.
             .Add("ck", GetType(System.Boolean))
@@ -58,11 +59,16 @@ Public Class CustomerDst
         End With
         With tbl0
             ' khbh alone is the key. Every customer row needs a distinct khbh, and a repeated one
-            ' raises a ConstraintException.
+            ' raises a ConstraintException. NewRow gives each new row its own Guid as khbh.
             .PrimaryKey = New DataColumn() {.Columns(0)}
         End With
+        AddHandler tbl0.TableNewRow, AddressOf NewCustomerRow
         Me.Tables.Add(tbl0)
         '--------------------------------
+    End Sub
+    
+    Private Sub NewCustomerRow(ByVal sender As Object, ByVal e As DataTableNewRowEventArgs)
+        e.Row("khbh") = Guid.NewGuid().ToString()
     End Sub
     
 End Class

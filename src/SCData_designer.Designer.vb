@@ -724,7 +724,7 @@ Public Class wlghsDst
         tColumns.Add("edate1", GetType(Date))
         tColumns.Add("edate2", GetType(Date))
         tColumns.Add("edate3", GetType(Date))
-        tColumns.Add("addrate", GetType(Date))
+        tColumns.Add("addrate", GetType(Single))
         tColumns.Add("remarks", GetType(String))
         tColumns = Nothing
         With tTable_wlghs

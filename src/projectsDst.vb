@@ -138,7 +138,7 @@ Public Class projectsDst
             .Add("jiaodu", GetType(Double))
             .Add("group", GetType(String))
             'New add in 23-11-2009
-            With .Add("x", GetType(Single))
+            With .Add("x", GetType(Double))
                 .DefaultValue = -1
                 .AllowDBNull = False
             End With

@@ -40,6 +40,11 @@ Public Class RecordSetTests
         again("projectid") = "PJ1"
         again("materid") = "M1"
         Assert.Throws(Of ConstraintException)(Sub() dinghuodan.Rows.Add(again))
+
+        Dim customers = New CustomerDst().Tables("Customer")
+        customers.Rows.Add(customers.NewRow())
+        customers.Rows.Add(customers.NewRow())
+        Assert.Equal(2, customers.Rows.Count)
     End Sub
 
     <Fact>
@@ -48,6 +53,7 @@ Public Class RecordSetTests
         Assert.IsType(Of btbpsDst)(ds)
         Assert.Equal("gyparts", ds.Tables(0).TableName)
         Assert.Equal(GetType(Integer), consts.GetClass("materprices").Tables("materprices").Columns("lotlimit").DataType)
+        consts.GetClass("wlghs").Tables("wlghs").Rows.Add("G1")("addrate") = 1.5
         Assert.ThrowsAny(Of Exception)(Function() consts.GetClass("nosuchset"))
     End Sub
 
@@ -67,6 +73,17 @@ Public Class RecordSetTests
         Assert.Equal("odcode", main.PrimaryKey(0).ColumnName)
         Assert.NotNull(main.Rows.Find("OD1"))
         Assert.Throws(Of ConstraintException)(Function() main.Rows.Add("OD1"))
+
+        Dim customers As CustomerDst
+        Using stream As New MemoryStream
+            formatter.Serialize(stream, New CustomerDst)
+            stream.Position = 0
+            customers = CType(formatter.Deserialize(stream), CustomerDst)
+        End Using
+        Dim customer = customers.Tables("Customer")
+        customer.Rows.Add(customer.NewRow())
+        customer.Rows.Add(customer.NewRow())
+        Assert.Equal(2, customer.Rows.Count)
     End Sub
 
     <Fact>
