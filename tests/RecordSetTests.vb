@@ -61,30 +61,27 @@ Public Class RecordSetTests
     Public Sub RecordSetSurvivesBinaryRoundTrip()
         Dim ds As New odmainsDst
         ds.Tables("odmains").Rows.Add("OD1")
-        Dim formatter As New BinaryFormatter
-        Dim copy As odmainsDst
-        Using stream As New MemoryStream
-            formatter.Serialize(stream, ds)
-            stream.Position = 0
-            copy = CType(formatter.Deserialize(stream), odmainsDst)
-        End Using
+        Dim copy = RoundTrip(ds)
         Assert.Equal(ds.Tables.Count, copy.Tables.Count)
         Dim main = copy.Tables("odmains")
         Assert.Equal("odcode", main.PrimaryKey(0).ColumnName)
         Assert.NotNull(main.Rows.Find("OD1"))
         Assert.Throws(Of ConstraintException)(Function() main.Rows.Add("OD1"))
 
-        Dim customers As CustomerDst
-        Using stream As New MemoryStream
-            formatter.Serialize(stream, New CustomerDst)
-            stream.Position = 0
-            customers = CType(formatter.Deserialize(stream), CustomerDst)
-        End Using
-        Dim customer = customers.Tables("Customer")
+        Dim customer = RoundTrip(New CustomerDst).Tables("Customer")
         customer.Rows.Add(customer.NewRow())
         customer.Rows.Add(customer.NewRow())
         Assert.Equal(2, customer.Rows.Count)
     End Sub
+
+    Private Shared Function RoundTrip(Of T As DataSet)(ByVal ds As T) As T
+        Dim formatter As New BinaryFormatter
+        Using stream As New MemoryStream
+            formatter.Serialize(stream, ds)
+            stream.Position = 0
+            Return CType(formatter.Deserialize(stream), T)
+        End Using
+    End Function
 
     <Fact>
     Public Sub GypartsHasWenluOnlyWhenTheSettingIsOn()
