@@ -25,8 +25,8 @@ Public Class statuschangeDst
     End Sub
     
     Private Sub BuildDataTables()
-        Dim xDst As DataTable = New DataTable("statuschange")
-        With xDst.Columns
+        Dim dt As DataTable = New DataTable("statuschange")
+        With dt.Columns
             .Add(("barcode"), GetType(String))
             ' id counts 1, 2, 3 across the whole table and does not restart for each barcode.
             Dim c1 As DataColumn = .Add(("id"), GetType(Integer))
@@ -45,12 +45,12 @@ Public Class statuschangeDst
             .Add(("niname"), GetType(String))
             .Add(("scantype"), GetType(Integer))
         End With
-        With xDst
+        With dt
             ' The key is barcode plus id, chosen by position, so barcode may not be null. Adding a
             ' column ahead of these two changes the key.
             .PrimaryKey = New DataColumn() {.Columns(0), .Columns(1)}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
     End Sub
     
 End Class
@@ -75,8 +75,8 @@ Public Class vipartsDst
     End Sub
     
     Private Sub BuildDataTables()
-        Dim xDst As DataTable = New DataTable("viparts")
-        With xDst.Columns
+        Dim dt As DataTable = New DataTable("viparts")
+        With dt.Columns
             .Add(("projectid"), GetType(String))
             .Add(("itemid"), GetType(String))
             ' vitemid numbers from 1 across the whole table, so it does not restart for each
@@ -88,23 +88,23 @@ Public Class vipartsDst
             c2 = Nothing
             .Add(("vname"), GetType(String))
         End With
-        With xDst
+        With dt
             .PrimaryKey = New DataColumn() {.Columns(0), .Columns(1), .Columns(2)}
         End With
-        Me.Tables.Add(xDst)
-        xDst = New DataTable("viitems")
-        With xDst.Columns
+        Me.Tables.Add(dt)
+        dt = New DataTable("viitems")
+        With dt.Columns
             .Add(("projectid"), GetType(String))
             .Add(("itemid"), GetType(String))
             ' Unlike in viparts, vitemid here is not auto-incremented, so the caller must set it.
             .Add(("vitemid"), GetType(Integer))
             .Add(("barcode"), GetType(String))
         End With
-        With xDst
+        With dt
             ' All four columns form the key, so none of them may be null.
             .PrimaryKey = New DataColumn() {.Columns(0), .Columns(1), .Columns(2), .Columns(3)}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
     End Sub
     
 End Class
@@ -126,8 +126,8 @@ Public Class beijiansDst
     End Sub
     
     Private Sub BuildDataTables()
-        Dim xDst As DataTable = New DataTable("beijians")
-        With xDst.Columns
+        Dim dt As DataTable = New DataTable("beijians")
+        With dt.Columns
             .Add(("materid"), GetType(String))
             .Add(("length"), GetType(Integer))
             .Add(("width"), GetType(Integer))
@@ -139,10 +139,10 @@ Public Class beijiansDst
             c4.DefaultValue = 1
             c4 = Nothing
         End With
-        With xDst
+        With dt
             .PrimaryKey = New DataColumn() {.Columns(0), .Columns(1), .Columns(2)}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
     End Sub
     
 End Class
@@ -164,9 +164,9 @@ Public Class caizhifengbianDst
     ''' named caizhifengbian already exists.
     ''' </summary>
     Public Sub BuildDataTables()
-        Dim xDst As DataTable = Nothing
-        xDst = New DataTable("caizhifengbian")
-        With xDst.Columns
+        Dim dt As DataTable = Nothing
+        dt = New DataTable("caizhifengbian")
+        With dt.Columns
             ' id has no auto-increment, so callers must set a unique, non-null id on every row.
             .Add(("id"), GetType(Integer))
             .Add(("GYtype"), GetType(String))
@@ -208,10 +208,10 @@ Public Class caizhifengbianDst
             c1.DefaultValue = "横纹"
             c1 = Nothing
         End With
-        With xDst
+        With dt
             .PrimaryKey = New DataColumn() {.Columns("id")}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
     End Sub
     
 End Class

@@ -16,8 +16,8 @@ Public Class askgysDst
     End Sub
     
     Private Sub BuildDataTables()
-        Dim xDst As DataTable = New DataTable("askgys")
-        With xDst.Columns
+        Dim dt As DataTable = New DataTable("askgys")
+        With dt.Columns
             .Add(("askid"), GetType(String))
             .Add(("pid"), GetType(String))
             .Add(("status"), GetType(String))
@@ -25,15 +25,15 @@ Public Class askgysDst
             .Add(("maker"), GetType(String))
             .Add(("remarks"), GetType(String))
         End With
-        With xDst
+        With dt
             ' askid alone keys askgys, by position.
             .PrimaryKey = New DataColumn() {.Columns(0)}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
         ' askgyitems is keyed by askid plus itemid. This class adds no relation to askgys, so
         ' items remain when an ask is deleted.
-        xDst = New DataTable("askgyitems")
-        With xDst.Columns
+        dt = New DataTable("askgyitems")
+        With dt.Columns
             .Add(("askid"), GetType(String))
             Dim c1 As DataColumn = .Add(("itemid"), GetType(Integer))
             ' No seed or step is set, so itemid starts at 0 (the DataColumn default) and counts 0,
@@ -50,10 +50,10 @@ Public Class askgysDst
             .Add(("notneed"), GetType(Boolean))
             .Add(("pricecol"), GetType(String))
         End With
-        With xDst
+        With dt
             .PrimaryKey = New DataColumn() {.Columns(0), .Columns(1)}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
     End Sub
     
 End Class

@@ -22,8 +22,8 @@ Public Class baobeisDst
     End Sub
     
     Private Sub BuildDataTables()
-        Dim xDst As DataTable = New DataTable("baobeis")
-        With xDst.Columns
+        Dim dt As DataTable = New DataTable("baobeis")
+        With dt.Columns
             .Add(("bbid"), GetType(String))
             .Add(("custid"), GetType(String))
             .Add(("shenbaoren"), GetType(String))
@@ -37,12 +37,12 @@ Public Class baobeisDst
             .Add(("dianming"), GetType(String))
             .Add(("baobeiremarks"), GetType(String))
         End With
-        With xDst
+        With dt
             ' The key is chosen by position, so bbid must stay the first column. It must be unique
             ' and may not be null.
             .PrimaryKey = New DataColumn() {.Columns(0)}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
     End Sub
     
 End Class

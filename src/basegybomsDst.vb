@@ -16,8 +16,8 @@ Public Class basegybomsDst
     End Sub
     
     Private Sub BuildDataTables()
-        Dim xDst As DataTable = New DataTable("basegyboms")
-        With xDst.Columns
+        Dim dt As DataTable = New DataTable("basegyboms")
+        With dt.Columns
             .Add(("gyid"), GetType(String))
             .Add(("version"), GetType(String))
             Dim c1 As DataColumn = .Add(("itemid"), GetType(Integer))
@@ -39,12 +39,12 @@ Public Class basegybomsDst
             c3.DefaultValue = 1
             c3 = Nothing
         End With
-        With xDst
+        With dt
             ' The key is chosen by position: gyid, version and itemid must stay the first three
             ' columns and be non-null.
             .PrimaryKey = New DataColumn() {.Columns(0), .Columns(1), .Columns(2)}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
     End Sub
     
 End Class

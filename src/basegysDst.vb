@@ -16,8 +16,8 @@ Public Class basegysDst
     End Sub
     
     Private Sub BuildDataTables()
-        Dim xDst As DataTable = New DataTable("basegys")
-        With xDst.Columns
+        Dim dt As DataTable = New DataTable("basegys")
+        With dt.Columns
             .Add(("gyid"), GetType(String))
             Dim c1 As DataColumn = .Add(("version"), GetType(String))
             ' Evaluated once at construction: the current time as an OLE Automation day count,
@@ -63,12 +63,12 @@ Public Class basegysDst
             c7 = Nothing
             .Add(("mdate"), GetType(Date))
         End With
-        With xDst
+        With dt
             ' The key is gyid plus version, by position; see the version default for how new rows
             ' can collide.
             .PrimaryKey = New DataColumn() {.Columns(0), .Columns(1)}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
     End Sub
     
 End Class

@@ -18,8 +18,8 @@ Public Class btbpsDst
     Private Sub BuildDataTables()
         ' The table is named gyparts, not btbps, so it is found as Tables("gyparts"), while
         ' GetClass("btbps") creates this class.
-        Dim xDst As DataTable = New DataTable("gyparts")
-        With xDst.Columns
+        Dim dt As DataTable = New DataTable("gyparts")
+        With dt.Columns
             .Add(("typeid"), GetType(String))
             .Add(("version"), GetType(String))
             ' itemid is not auto-incremented. As part of the key it must be set by the caller and
@@ -33,11 +33,11 @@ Public Class btbpsDst
             .Add(("angle"), GetType(Integer))
             .Add(("materid"), GetType(String))
         End With
-        With xDst
+        With dt
             ' The key is the first three columns by position; reordering them changes the key.
             .PrimaryKey = New DataColumn() {.Columns(0), .Columns(1), .Columns(2)}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
     End Sub
     
 End Class

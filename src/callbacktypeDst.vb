@@ -19,19 +19,19 @@ Public Class callbacktypeDst
     End Sub
     
     Private Sub BuildDataTables()
-        Dim xDst As DataTable = New DataTable("callbacktype")
-        With xDst.Columns
+        Dim dt As DataTable = New DataTable("callbacktype")
+        With dt.Columns
             .Add(("callbacktypeid"), GetType(String))
             .Add(("callbacktypename"), GetType(String))
             .Add(("istrue"), GetType(Boolean))
             .Add(("remarks"), GetType(String))
         End With
-        With xDst
+        With dt
             ' callbacktypeid is the key, taken by position. It must stay first, be unique and not
             ' be null.
             .PrimaryKey = New DataColumn() {.Columns(0)}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
     End Sub
     
 End Class

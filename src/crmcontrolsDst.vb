@@ -19,8 +19,8 @@ Public Class crmcontrolsDst
     End Sub
     
     Private Sub BuildDataTables()
-        Dim xDst As DataTable = New DataTable("crmcontrols")
-        With xDst.Columns
+        Dim dt As DataTable = New DataTable("crmcontrols")
+        With dt.Columns
             .Add(("crmcontrolsid"), GetType(String))
             .Add(("crmcontrolsname"), GetType(String))
             .Add(("crmcontrolstext"), GetType(String))
@@ -29,12 +29,12 @@ Public Class crmcontrolsDst
             .Add(("grade"), GetType(Integer))
             .Add(("parentid"), GetType(String))
         End With
-        With xDst
+        With dt
             ' Only crmcontrolsid is the key, picked by position. parentid and grade carry no
             ' constraint here, so nothing checks that a parentid exists.
             .PrimaryKey = New DataColumn() {.Columns(0)}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
     End Sub
     
 End Class

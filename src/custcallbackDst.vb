@@ -19,8 +19,8 @@ Public Class custcallbackDst
     End Sub
     
     Private Sub BuildDataTables()
-        Dim xDst As DataTable = New DataTable("custcallback")
-        With xDst.Columns
+        Dim dt As DataTable = New DataTable("custcallback")
+        With dt.Columns
             .Add(("callbackid"), GetType(String))
             .Add(("custid"), GetType(String))
             .Add(("callbackname"), GetType(String))
@@ -31,12 +31,12 @@ Public Class custcallbackDst
             .Add(("filldates"), GetType(Date))
             .Add(("callbackcontent"), GetType(String))
         End With
-        With xDst
+        With dt
             ' The key is callbackid plus custid, so one callbackid may appear once per customer.
             ' Both must be non-null and must stay the first two columns.
             .PrimaryKey = New DataColumn() {.Columns(0), .Columns(1)}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
     End Sub
     
 End Class

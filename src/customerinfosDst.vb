@@ -22,8 +22,8 @@ Public Class customerinfosDst
     End Sub
     
     Private Sub BuildDataTables()
-        Dim xDst As DataTable = New DataTable("customerinfos")
-        With xDst.Columns
+        Dim dt As DataTable = New DataTable("customerinfos")
+        With dt.Columns
             .Add(("custid"), GetType(String))
             .Add(("custcode"), GetType(String))
             .Add(("status"), GetType(String))
@@ -56,16 +56,16 @@ Public Class customerinfosDst
             .Add(("remarks"), GetType(String))
             .Add(("bbid"), GetType(String))
         End With
-        With xDst
+        With dt
             ' The key is chosen by position: custid must stay the first column, be unique and not
             ' be null.
             .PrimaryKey = New DataColumn() {.Columns(0)}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
         ' This class adds no relation between the two tables, so deleting a customer row leaves
         ' its items in place.
-        xDst = New DataTable("customerinfoitems")
-        With xDst.Columns
+        dt = New DataTable("customerinfoitems")
+        With dt.Columns
             .Add(("custid"), GetType(String))
             Dim c1 As DataColumn = .Add(("itemid"), GetType(String))
             ' Setting AutoIncrement coerces this column to Int32, so itemid holds 1, 2, 3 rather
@@ -84,10 +84,10 @@ Public Class customerinfosDst
             ' ct defaults to 1 but still accepts DBNull if it is set explicitly.
             .Add(("ct"), GetType(Integer)).DefaultValue = 1
         End With
-        With xDst
+        With dt
             .PrimaryKey = New DataColumn() {.Columns(0), .Columns(1)}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
     End Sub
     
 End Class

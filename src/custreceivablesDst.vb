@@ -21,8 +21,8 @@ Public Class custreceivablesDst
     ''' parent.
     ''' </summary>
     Private Sub BuildDataTables()
-        Dim xDst As DataTable = New DataTable("custreceivables")
-        With xDst.Columns
+        Dim dt As DataTable = New DataTable("custreceivables")
+        With dt.Columns
             .Add(("receivablesid"), GetType(String))
             .Add(("custid"), GetType(String))
             .Add(("status"), GetType(String))
@@ -32,12 +32,12 @@ Public Class custreceivablesDst
             .Add(("entryman"), GetType(String))
             .Add(("remarks"), GetType(String))
         End With
-        With xDst
+        With dt
             .PrimaryKey = New DataColumn() {.Columns(0)}
         End With
-        Me.Tables.Add(xDst)
-        xDst = New DataTable("custreceivableitems")
-        With xDst.Columns
+        Me.Tables.Add(dt)
+        dt = New DataTable("custreceivableitems")
+        With dt.Columns
             .Add(("receivablesid"), GetType(String))
             Dim c1 As DataColumn = .Add(("itemid"), GetType(Integer))
             ' itemid counts from 1 across the whole items table, not per receivablesid.
@@ -51,10 +51,10 @@ Public Class custreceivablesDst
             .Add(("categoryid"), GetType(String))
             .Add(("remarks"), GetType(String))
         End With
-        With xDst
+        With dt
             .PrimaryKey = New DataColumn() {.Columns(0), .Columns(1)}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
     End Sub
     
 End Class

@@ -16,8 +16,8 @@ Public Class flowaskgysDst
     End Sub
     
     Private Sub BuildDataTables()
-        Dim xDst As DataTable = New DataTable("flowaskgys")
-        With xDst.Columns
+        Dim dt As DataTable = New DataTable("flowaskgys")
+        With dt.Columns
             .Add(("bcode"), GetType(String))
             .Add(("runfrm"), GetType(String))
             .Add(("oldstatus"), GetType(String))
@@ -38,12 +38,12 @@ Public Class flowaskgysDst
             .Add(("reader"), GetType(String))
             .Add(("readdate"), GetType(Date))
         End With
-        With xDst
+        With dt
             ' The first five columns form the key, by position, so bcode, runfrm, oldstatus,
             ' bstatus and itemid must all be non-null.
             .PrimaryKey = New DataColumn() {.Columns(0), .Columns(1), .Columns(2), .Columns(3), .Columns(4)}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
     End Sub
     
 End Class

@@ -19,8 +19,8 @@ Public Class flowcustomerinfosDst
     ''' Builds one table of status steps for a record; all keys are taken by position.
     ''' </summary>
     Private Sub BuildDataTables()
-        Dim xDst As DataTable = New DataTable("flowcustomerinfos")
-        With xDst.Columns
+        Dim dt As DataTable = New DataTable("flowcustomerinfos")
+        With dt.Columns
             .Add(("bcode"), GetType(String))
             .Add(("runfrm"), GetType(String))
             .Add(("oldstatus"), GetType(String))
@@ -43,12 +43,12 @@ Public Class flowcustomerinfosDst
             .Add(("reader"), GetType(String))
             .Add(("readdate"), GetType(Date))
         End With
-        With xDst
+        With dt
             ' The first five columns form the key, so bcode, runfrm, oldstatus, bstatus and itemid
             ' may not be null. Reordering those columns changes the key.
             .PrimaryKey = New DataColumn() {.Columns(0), .Columns(1), .Columns(2), .Columns(3), .Columns(4)}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
     End Sub
     
 End Class

@@ -16,8 +16,8 @@ Public Class gybomsDst
     End Sub
     
     Private Sub BuildDataTables()
-        Dim xDst As DataTable = New DataTable("gyboms")
-        With xDst.Columns
+        Dim dt As DataTable = New DataTable("gyboms")
+        With dt.Columns
             .Add(("typeid"), GetType(String))
             .Add(("version"), GetType(String))
             ' itemid starts at 0, the default seed, and counts across the whole table, not per
@@ -43,12 +43,12 @@ Public Class gybomsDst
             .Add(("isinstand"), GetType(Boolean))
             .Add(("basebomid"), GetType(Integer))
         End With
-        With xDst
+        With dt
             ' The key is chosen by position: typeid, version and itemid must stay the first three
             ' columns and be non-null.
             .PrimaryKey = New DataColumn() {.Columns(0), .Columns(1), .Columns(2)}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
     End Sub
     
 End Class

@@ -23,8 +23,8 @@ Public Class houseinfosDst
     ''' DBNull.
     ''' </summary>
     Private Sub BuildDataTables()
-        Dim xDst As DataTable = New DataTable("houseinfos")
-        With xDst.Columns
+        Dim dt As DataTable = New DataTable("houseinfos")
+        With dt.Columns
             .Add(("houseid"), GetType(String))
             .Add(("housename"), GetType(String))
             .Add(("housecode"), GetType(String))
@@ -40,12 +40,12 @@ Public Class houseinfosDst
             .Add(("address"), GetType(String))
             .Add(("remarks"), GetType(String))
         End With
-        With xDst
+        With dt
             ' houseid is the only key column, picked by position, so it must stay first, be unique
             ' and not be null.
             .PrimaryKey = New DataColumn() {.Columns(0)}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
     End Sub
     
 End Class

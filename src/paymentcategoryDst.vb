@@ -19,19 +19,19 @@ Public Class paymentcategoryDst
     End Sub
     
     Private Sub BuildDataTables()
-        Dim xDst As DataTable = New DataTable("paymentcategory")
-        With xDst.Columns
+        Dim dt As DataTable = New DataTable("paymentcategory")
+        With dt.Columns
             .Add(("categoryid"), GetType(String))
             .Add(("categoryname"), GetType(String))
             .Add(("istrue"), GetType(Boolean))
             .Add(("remarks"), GetType(String))
         End With
-        With xDst
+        With dt
             ' categoryid is the key, taken by position. It must stay first, be unique and not be
             ' null.
             .PrimaryKey = New DataColumn() {.Columns(0)}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
     End Sub
     
 End Class

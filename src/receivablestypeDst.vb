@@ -19,18 +19,18 @@ Public Class receivablestypeDst
     End Sub
     
     Private Sub BuildDataTables()
-        Dim xDst As DataTable = New DataTable("receivablestype")
-        With xDst.Columns
+        Dim dt As DataTable = New DataTable("receivablestype")
+        With dt.Columns
             .Add(("typeid"), GetType(String))
             .Add(("TypeName"), GetType(String))
             .Add(("istrue"), GetType(Boolean))
             .Add(("remarks"), GetType(String))
         End With
-        With xDst
+        With dt
             ' typeid is the key, taken by position. It must stay first, be unique and not be null.
             .PrimaryKey = New DataColumn() {.Columns(0)}
         End With
-        Me.Tables.Add(xDst)
+        Me.Tables.Add(dt)
     End Sub
     
 End Class
