@@ -33,15 +33,13 @@ Public Class bccustsserverDst
         c = t.Columns
 
         '- make new columns and add them to the collection
-        Dim tmpcol As DataColumn
         ' fuid numbers the rows added here from 1 in steps of 1: the first new row gets 1, the
         ' next 2. As the key it must stay the first column.
-        tmpcol = c.Add("fuid", GetType(Int32))
-        With tmpcol
+        With c.Add("fuid", GetType(Int32))
             .AllowDBNull = False
             .AutoIncrement = True
-            .AutoIncrementSeed = CType(1, Int64)
-            .AutoIncrementStep = CType(1, Int64)
+            .AutoIncrementSeed = 1
+            .AutoIncrementStep = 1
         End With
         c.Add("custid", GetType(String))
         c.Add("stype", GetType(Int32))

@@ -24,8 +24,7 @@ Public Class btbpsDst
             .Add(("version"), GetType(String))
             ' itemid is not auto-incremented. As part of the key it must be set by the caller and
             ' be non-null.
-            Dim c2 As DataColumn = .Add(("itemid"), GetType(Integer))
-            c2 = Nothing
+            .Add(("itemid"), GetType(Integer))
             .Add(("gytypeid"), GetType(String))
             .Add(("gyname"), GetType(String))
             .Add(("parentid"), GetType(String))

@@ -34,10 +34,9 @@ Public Class flowoutqstsDst
             .Add("bstatus", GetType(String))
             ' itemid numbers rows 1, 2, 3 within this table instance only. Another DataSet starts
             ' again at 1.
-            Dim dc As DataColumn = .Add("itemid", GetType(Integer))
-            With dc
-                .AutoIncrementStep = CType(1, Long)
-                .AutoIncrementSeed = CType(1, Long)
+            With .Add("itemid", GetType(Integer))
+                .AutoIncrementStep = 1
+                .AutoIncrementSeed = 1
                 .AutoIncrement = True
             End With
             .Add("frmtype", GetType(String))

@@ -32,8 +32,7 @@ Public Class flowpremainDst
             .Add("runfrm", GetType(String))
             .Add("oldstatus", GetType(String))
             .Add("bstatus", GetType(String))
-            Dim dc As DataColumn = .Add("itemid", GetType(Integer))
-            With dc
+            With .Add("itemid", GetType(Integer))
                 .AutoIncrement = True  'enabled auto increment
                 .AutoIncrementSeed = 1  'starts at 1
                 .AutoIncrementStep = 1  'increments by 1

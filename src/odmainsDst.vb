@@ -76,8 +76,7 @@ Public Class odmainsDst
             .Add("desc21", GetType(String))  '甲方拍摄单号
             ' Rows added without desc22 hold 0.01 rather than null. Setting DBNull raises an
             ' error.
-            Dim tmp As DataColumn = .Add("desc22", GetType(Double))
-            With tmp
+            With .Add("desc22", GetType(Double))
                 .DefaultValue = 0.01
                 .AllowDBNull = False
             End With
@@ -97,8 +96,7 @@ Public Class odmainsDst
             .Add("odcode", GetType(String))
             ' The counter runs across the whole oditems table, not per order. If one order has
             ' items 1 to 3, the next order's items start at 4.
-            Dim tmpcol As DataColumn = .Add("itemid", GetType(Integer))
-            With tmpcol
+            With .Add("itemid", GetType(Integer))
                 .AutoIncrement = True  'enabled auto increment
                 .AutoIncrementSeed = 1  'starts at 1
                 .AutoIncrementStep = 1  'increments by 1
@@ -152,8 +150,7 @@ Public Class odmainsDst
         With tbl0.Columns
             .Add("odcode", GetType(String))
             ' pjitems keeps its own itemid counter, independent of the one in oditems.
-            Dim tmpcol As DataColumn = .Add("itemid", GetType(Integer))
-            With tmpcol
+            With .Add("itemid", GetType(Integer))
                 .AutoIncrement = True  'enabled auto increment
                 .AutoIncrementSeed = 1  'starts at 1
                 .AutoIncrementStep = 1  'increments by 1
@@ -177,8 +174,7 @@ Public Class odmainsDst
             ' pitemid is not auto-numbered, so the caller sets it. Because it is part of the key,
             ' it cannot be null.
             .Add("pitemid", GetType(Integer))
-            Dim tmpcol As DataColumn = .Add("itemid", GetType(Integer))
-            With tmpcol
+            With .Add("itemid", GetType(Integer))
                 .AutoIncrement = True  'enabled auto increment
                 .AutoIncrementSeed = 1  'starts at 1
                 .AutoIncrementStep = 1  'increments by 1

@@ -30,11 +30,10 @@ Public Class odmatersDst
             .Add("wkid", GetType(String))
             .Add("materid", GetType(String))
             ' itemid1 is the only auto-numbered column, counting 1, 2, 3 across the whole table.
-            Dim col As DataColumn = .Add("itemid1", GetType(Integer))
-            With col
+            With .Add("itemid1", GetType(Integer))
                 .AutoIncrement = True
-                .AutoIncrementSeed = CType(1, Long)
-                .AutoIncrementStep = CType(1, Long)
+                .AutoIncrementSeed = 1
+                .AutoIncrementStep = 1
             End With
             .Add("unitct", GetType(Single))
             .Add("stype", GetType(Integer))  '所属类型

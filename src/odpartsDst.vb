@@ -24,11 +24,10 @@ Public Class odpartsDst
         With tbl.Columns
             .Add("odcode", GetType(String))
             ' itemid counts 1, 2, 3 across all orders in this table, not per order.
-            Dim col As DataColumn = .Add("itemid", GetType(Integer))
-            With col
+            With .Add("itemid", GetType(Integer))
                 .AutoIncrement = True
-                .AutoIncrementSeed = CType(1, Long)
-                .AutoIncrementStep = CType(1, Long)
+                .AutoIncrementSeed = 1
+                .AutoIncrementStep = 1
             End With
             .Add("mpsno", GetType(String))
             .Add("wkid", GetType(String))

@@ -57,11 +57,10 @@ Public Class outqstsDst
             .Add("qid", GetType(String))
             ' itemid counts across all requests in outqstitems. The second request's items
             ' continue after the first's.
-            Dim col As DataColumn = .Add("itemid", GetType(Integer))
-            With col
+            With .Add("itemid", GetType(Integer))
                 .AutoIncrement = True
-                .AutoIncrementSeed = CType(1, Long)
-                .AutoIncrementStep = CType(1, Long)
+                .AutoIncrementSeed = 1
+                .AutoIncrementStep = 1
             End With
             .Add("inno", GetType(String)) '相关入库编号
             .Add("initemid", GetType(Integer)) '入库中间主键ID

@@ -49,8 +49,7 @@ Public Class premainDst
             ' a conversion.
             .Add("desc7", GetType(Integer))
             ' Same rule as odmains: rows added without desc22 hold 0.01, and DBNull is refused.
-            Dim tmp As DataColumn = .Add("desc22", GetType(Double))
-            With tmp
+            With .Add("desc22", GetType(Double))
                 .DefaultValue = 0.01
                 .AllowDBNull = False
             End With
@@ -65,8 +64,7 @@ Public Class premainDst
         With tbl.Columns
             .Add("preid", GetType(String))
             ' itemid counts across all preid values in preitems, not per preid.
-            Dim col As DataColumn = .Add("itemid", GetType(Integer))
-            With col
+            With .Add("itemid", GetType(Integer))
                 .AutoIncrement = True  'enabled auto increment
                 .AutoIncrementSeed = 1  'starts at 1
                 .AutoIncrementStep = 1  'increments by 1

@@ -39,12 +39,10 @@ Public Class yclpansDst
         c.Add("makedate", GetType(DateTime))
         c.Add("maker", GetType(String))
         c.Add("date1", GetType(DateTime))
-        Dim tmpcol As DataColumn
         ' daizhiqi rejects DBNull and defaults to 3, so a new row holds 3 unless set otherwise.
-        tmpcol = c.Add("daizhiqi", GetType(Int32))
-        With tmpcol
+        With c.Add("daizhiqi", GetType(Int32))
             .AllowDBNull = False
-            .DefaultValue = CType(3, Int32)
+            .DefaultValue = 3
         End With
         c.Add("remarks", GetType(String))
         c.Add("ckid", GetType(String))
@@ -67,23 +65,17 @@ Public Class yclpansDst
         '- make new columns and add them to the collection
         c.Add("panid", GetType(String))
         c.Add("materid", GetType(String))
-        Dim xcc1 As DataColumn
         ' xiancun, uprice and isckct all reject DBNull and start at 0. Totals over them therefore
         ' need no null checks.
-        xcc1 = c.Add("xiancun", GetType(Single))
-        With xcc1
+        With c.Add("xiancun", GetType(Single))
             .AllowDBNull = False
             .DefaultValue = 0
         End With
-        Dim xcc2 As DataColumn
-        xcc2 = c.Add("uprice", GetType(Double))
-        With xcc2
+        With c.Add("uprice", GetType(Double))
             .AllowDBNull = False
             .DefaultValue = 0
         End With
-        Dim xcc3 As DataColumn
-        xcc3 = c.Add("isckct", GetType(Single))
-        With xcc3
+        With c.Add("isckct", GetType(Single))
             .AllowDBNull = False
             .DefaultValue = 0
         End With
